@@ -1,0 +1,123 @@
+' --------------------------------------------------------------------------------------------------------
+' ClassWave
+' Purpose: Class for wave computation
+'---------------------------------------------------------------------------------------------------------
+
+Public Class Wave
+    Public d As Double ' Water depth (m)
+    Public H As Double ' Wave height (m)
+    Public T As Double ' Wave period (s)
+    Public kd As Double
+    Public L As Double
+    Public k As Double
+    Public C As Double
+    Public Cg As Double
+    Public Fmax As Double ' Maximum force (N)
+    Public FDmax As Double ' Maximum drag force (N)
+    Public FImax As Double ' Maximum inertia force (N)
+    Public FLmax As Double ' Maximum lift force (N)
+
+    Public Sub NormalForce(ByVal H As Double, ByVal T As Double, ByVal d As Double, ByVal Zdiv As Double, ByVal Tdiv As Double, ByVal kd As Double, ByVal k As Double, ByVal Cd As Double, ByVal Cm As Double, ByVal dia As Double)
+        Dim twoPi As Double = 2 * Math.PI
+        Dim CL As Double, zeta As Double, Cosh As Double, tadawes As Double, phidot As Double, Fdrag As Double, Finertia As Double, Zlift As Double, n As Double, No As Double
+        Dim pi As Double = Math.PI
+        ' Here g is the angular frequency 2π/T, not gravity.
+        Dim g = twoPi / T, dt = T / Tdiv, dz = d / Zdiv, dia2 = 1.0295616717635065
+        Dim amp As Double = H / 2
+        Dim Sinh2kd As Double = Math.Sinh(2 * kd)
+        Dim Sinhkd As Double = Math.Sinh(kd)
+        Dim Coshkd As Double = Math.Cosh(kd)
+        Dim Tanh As Double = Math.Tanh(kd)
+        Dim dragFactor As Double = Sinh2kd / (2 * kd) + 1
+        Dim c1 As Double = H / 2 * g * T / dia
+
+        ' c1 reduces to πH/dia; H = 2 and dia = 1 give c1 ≈ 6.28 and CL ≈ 1.78. At 20 or more, CL
+        ' keeps its default of zero.
+        If c1 <= 3 Then
+            CL = 0
+        End If
+        If c1 > 3 And c1 < 9 Then
+            CL = 0.245 * c1 + 0.245
+        End If
+        If c1 >= 9 And c1 < 20 Then
+            CL = -0.155 * c1 + 3.85
+        End If
+        '
+        FLmax = 0
+        Fmax = 0 : FDmax = 0 : FImax = 0
+        For n = 1 To Tdiv + 1 Step 1
+            tadawes = (n - 1) * dt
+            ' Drag
+            Fdrag = dia2 * 9.81 / 2 * dia * Cd * amp * amp * kd * Math.Cos(g * tadawes) * Math.Abs(Math.Cos(g * tadawes)) * dragFactor / Sinh2kd
+            ' inertia
+            Finertia = -dia2 * 9.81 / 4 * dia * dia * Cm * pi * amp * Tanh * Math.Sin(g * tadawes)
+
+            Fdrag = Math.Abs(Fdrag)
+            Finertia = Math.Abs(Finertia)
+            If Fdrag > FDmax Then FDmax = Fdrag
+            If Finertia > FImax Then FImax = Finertia
+
+            ' The drag and inertia peaks fall at different phases, so their sum is an upper bound.
+            Fmax = FDmax + FImax
+            Zlift = 0
+            For No = 1 To Zdiv
+                ' Lift is summed at the midpoint of each depth strip below still water.
+                zeta = -(No - 0.5) * dz
+                Cosh = Math.Cosh(k * (d + zeta))
+                phidot = H / 2 * g * Cosh / Sinhkd * Math.Sin(g * tadawes)
+                Zlift = Zlift + (1 / 2) * CL * dia2 * dia * phidot * phidot * dz
+            Next
+            If Zlift > FLmax Then FLmax = Zlift
+        Next
+    End Sub
+    Public Sub Newton(ByVal d As Double, ByVal T As Double)
+        Dim twoPi As Double = 2 * Math.PI, g As Double = 9.8
+        Dim kd1 As Double, kd0 As Double
+        Dim A As Double, Err As Double, itmax As Integer, Eps As Double
+        Dim Tanh As Double, L As Double
+        Dim Sinh2kd As Double
+
+        itmax = 100
+
+        ' Newton's method solves kd·tanh(kd) = A, where A is the deep-water kd. For example, d =
+        ' 10 and T = 8 give A ≈ 0.63.
+        A = twoPi * d / (g * T * T / twoPi)
+        Err = 10
+        Eps = 0.00001
+
+        kd1 = 0
+        ' Above itmax (100), coth(kd) equals 1 in double precision, so kd is taken as A without
+        ' iterating.
+        If A > itmax Then
+            kd1 = A
+        ElseIf A < 1 Then
+            kd0 = Math.Sqrt(d)
+            Do While Math.Abs(Err) > Eps
+                Tanh = Math.Sinh(kd0)
+                L = Math.Cosh(kd0) / Tanh
+                kd1 = kd0 - (kd0 - A * L) / (1 + A * ((L * L) - 1))
+                ' The iteration stops when the relative step falls below Eps.
+                Err = 1 - (kd1 / kd0)
+                kd0 = kd1
+            Loop
+        Else
+            kd0 = A
+            Do While Math.Abs(Err) > Eps
+                Tanh = Math.Sinh(kd0)
+                L = Math.Cosh(kd0) / Tanh
+                kd1 = kd0 - (kd0 - A * L) / (1 + A * ((L * L) - 1))
+                Err = 1 - (kd1 / kd0)
+                kd0 = kd1
+            Loop
+        End If
+
+        kd = kd1
+        ' Me is needed because the local L shadows this field.
+        Me.L = twoPi * d / kd
+        C = twoPi * d / T / kd
+        Sinh2kd = Math.Sinh(2 * kd)
+        Cg = C / 2 * (1 + (2 * kd) / Sinh2kd)
+        k = kd / d
+    End Sub
+
+End Class
