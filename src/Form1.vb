@@ -2,7 +2,13 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Double.Parse throws on empty or non-numeric text, so clicking right after a reset fails.
+        ' Empty or non-numeric text, as right after a reset, is reported instead of parsed.
+        For Each Box As TextBox In {Me.Depth, Me.Period, Me.Wheight, Me.Diameter, Me.Drag, Me.Mass, Me.NumT, Me.NumH}
+            If Not Double.TryParse(Box.Text, Nothing) Then
+                MessageBox.Show("請輸入數值")
+                Exit Sub
+            End If
+        Next
         Dim DD As Double = Double.Parse(Me.Depth.Text)
         Dim PP As Double = Double.Parse(Me.Period.Text)
         Dim HH As Double = Double.Parse(Me.Wheight.Text)

@@ -58,4 +58,21 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ComputeAfterResetReportsTheEmptyInputInsteadOfFailing()
+        Using form = ComputedForm(), closer As New Timer With {.Interval = 300}
+            Dim reports = 0
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms
+                                            If open IsNot form Then reports += 1 : open.Close() : Exit For
+                                        Next
+                                    End Sub
+            closer.Start()
+            Click(form, "Button2")
+            Click(form, "Button1")
+            Assert.Equal(1, reports)
+            Assert.Equal("", Box(form, "MaxF").Text)
+        End Using
+    End Sub
+
 End Class
