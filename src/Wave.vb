@@ -19,17 +19,16 @@ Public Class Wave
 
     Public Sub NormalForce(ByVal H As Double, ByVal T As Double, ByVal d As Double, ByVal Zdiv As Double, ByVal Tdiv As Double, ByVal kd As Double, ByVal k As Double, ByVal Cd As Double, ByVal Cm As Double, ByVal dia As Double)
         Dim twoPi As Double = 2 * Math.PI
-        Dim CL As Double, zeta As Double, Cosh As Double, tadawes As Double, phidot As Double, Fdrag As Double, Finertia As Double, Zlift As Double, n As Double, No As Double
+        Dim CL As Double, zeta As Double, Cosh As Double, time As Double, phidot As Double, Fdrag As Double, Finertia As Double, Zlift As Double, n As Double, No As Double
         Dim pi As Double = Math.PI
-        ' Here g is the angular frequency 2π/T, not gravity.
-        Dim g = twoPi / T, dt = T / Tdiv, dz = d / Zdiv, dia2 = 1.0295616717635065
+        Dim omega = twoPi / T, dt = T / Tdiv, dz = d / Zdiv, rho = 10.1 / 9.81
         Dim amp As Double = H / 2
         Dim Sinh2kd As Double = Math.Sinh(2 * kd)
         Dim Sinhkd As Double = Math.Sinh(kd)
         Dim Coshkd As Double = Math.Cosh(kd)
         Dim Tanh As Double = Math.Tanh(kd)
         Dim dragFactor As Double = Sinh2kd / (2 * kd) + 1
-        Dim c1 As Double = H / 2 * g * T / dia
+        Dim c1 As Double = H / 2 * omega * T / dia
 
         ' c1 reduces to πH/dia; H = 2 and dia = 1 give c1 ≈ 6.28 and CL ≈ 1.78. At 20 or more, CL
         ' keeps its default of zero.
@@ -46,11 +45,11 @@ Public Class Wave
         FLmax = 0
         Fmax = 0 : FDmax = 0 : FImax = 0
         For n = 1 To Tdiv + 1 Step 1
-            tadawes = (n - 1) * dt
+            time = (n - 1) * dt
             ' Drag
-            Fdrag = dia2 * 9.81 / 2 * dia * Cd * amp * amp * kd * Math.Cos(g * tadawes) * Math.Abs(Math.Cos(g * tadawes)) * dragFactor / Sinh2kd
+            Fdrag = rho * 9.81 / 2 * dia * Cd * amp * amp * kd * Math.Cos(omega * time) * Math.Abs(Math.Cos(omega * time)) * dragFactor / Sinh2kd
             ' inertia
-            Finertia = -dia2 * 9.81 / 4 * dia * dia * Cm * pi * amp * Tanh * Math.Sin(g * tadawes)
+            Finertia = -rho * 9.81 / 4 * dia * dia * Cm * pi * amp * Tanh * Math.Sin(omega * time)
 
             Fdrag = Math.Abs(Fdrag)
             Finertia = Math.Abs(Finertia)
@@ -64,8 +63,8 @@ Public Class Wave
                 ' Lift is summed at the midpoint of each depth strip below still water.
                 zeta = -(No - 0.5) * dz
                 Cosh = Math.Cosh(k * (d + zeta))
-                phidot = H / 2 * g * Cosh / Sinhkd * Math.Sin(g * tadawes)
-                Zlift = Zlift + (1 / 2) * CL * dia2 * dia * phidot * phidot * dz
+                phidot = H / 2 * omega * Cosh / Sinhkd * Math.Sin(omega * time)
+                Zlift = Zlift + (1 / 2) * CL * rho * dia * phidot * phidot * dz
             Next
             If Zlift > FLmax Then FLmax = Zlift
         Next
