@@ -25,7 +25,6 @@ Public Class Wave
         Dim amp As Double = H / 2
         Dim Sinh2kd As Double = Math.Sinh(2 * kd)
         Dim Sinhkd As Double = Math.Sinh(kd)
-        Dim Coshkd As Double = Math.Cosh(kd)
         Dim Tanh As Double = Math.Tanh(kd)
         Dim dragFactor As Double = Sinh2kd / (2 * kd) + 1
         Dim c1 As Double = H / 2 * omega * T / dia
