@@ -27,18 +27,18 @@ Public Class Wave
         Dim Sinhkd As Double = Math.Sinh(kd)
         Dim Tanh As Double = Math.Tanh(kd)
         Dim dragFactor As Double = Sinh2kd / (2 * kd) + 1
-        Dim c1 As Double = H / 2 * omega * T / dia
+        Dim KC As Double = H / 2 * omega * T / dia
 
-        ' c1 reduces to πH/dia; H = 2 and dia = 1 give c1 ≈ 6.28 and CL ≈ 1.78. At 20 or more, CL
-        ' keeps its default of zero.
-        If c1 <= 3 Then
+        ' KC, the Keulegan–Carpenter number, reduces to πH/dia; H = 2 and dia = 1 give KC ≈ 6.28 and
+        ' CL ≈ 1.78. At 20 or more, CL keeps its default of zero.
+        If KC <= 3 Then
             CL = 0
         End If
-        If c1 > 3 And c1 < 9 Then
-            CL = 0.245 * c1 + 0.245
+        If KC > 3 And KC < 9 Then
+            CL = 0.245 * KC + 0.245
         End If
-        If c1 >= 9 And c1 < 20 Then
-            CL = -0.155 * c1 + 3.85
+        If KC >= 9 And KC < 20 Then
+            CL = -0.155 * KC + 3.85
         End If
         '
         FLmax = 0

@@ -14,14 +14,14 @@ Public Class WaveTests
         Assert.Equal(9.8 * T * T / (2 * Math.PI) * Math.Tanh(wave.kd), wave.L, 3)
     End Sub
 
-    ' With H = 2, c1 = πH/D is 2.09 for D = 3, 6.28 for D = 1, 12.57 for D = 0.5 and 25.13 for
+    ' With H = 2, KC = πH/D is 2.09 for D = 3, 6.28 for D = 1, 12.57 for D = 0.5 and 25.13 for
     ' D = 0.25. The maximum lift, at sin(ωt) = 1, is CL·½·ρ·D·(aω/sinh(kd))²·(d/2 + sinh(2kd)/(4k)).
     <Theory>
     <InlineData(3.0, 0.0)>
     <InlineData(1.0, 0.245 * Math.PI * 2 + 0.245)>
     <InlineData(0.5, -0.155 * Math.PI * 4 + 3.85)>
     <InlineData(0.25, 0.0)>
-    Public Sub LiftCoefficientFollowsTheRangesOfC1(dia As Double, CL As Double)
+    Public Sub LiftCoefficientFollowsTheRangesOfKC(dia As Double, CL As Double)
         Dim wave As New Morison.Wave
         wave.Newton(10, 8)
         wave.NormalForce(2, 8, 10, 200, 24, wave.kd, wave.k, 1, 2, dia)
