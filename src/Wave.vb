@@ -72,7 +72,7 @@ Public Class Wave
         Dim twoPi As Double = 2 * Math.PI, g As Double = 9.8
         Dim kd1 As Double, kd0 As Double
         Dim A As Double, Err As Double, itmax As Integer, Eps As Double
-        Dim Tanh As Double, L As Double
+        Dim Sinh As Double, Coth As Double
         Dim Sinh2kd As Double
 
         itmax = 100
@@ -91,9 +91,9 @@ Public Class Wave
         ElseIf A < 1 Then
             kd0 = Math.Sqrt(d)
             Do While Math.Abs(Err) > Eps
-                Tanh = Math.Sinh(kd0)
-                L = Math.Cosh(kd0) / Tanh
-                kd1 = kd0 - (kd0 - A * L) / (1 + A * ((L * L) - 1))
+                Sinh = Math.Sinh(kd0)
+                Coth = Math.Cosh(kd0) / Sinh
+                kd1 = kd0 - (kd0 - A * Coth) / (1 + A * ((Coth * Coth) - 1))
                 ' The iteration stops when the relative step falls below Eps.
                 Err = 1 - (kd1 / kd0)
                 kd0 = kd1
@@ -101,17 +101,16 @@ Public Class Wave
         Else
             kd0 = A
             Do While Math.Abs(Err) > Eps
-                Tanh = Math.Sinh(kd0)
-                L = Math.Cosh(kd0) / Tanh
-                kd1 = kd0 - (kd0 - A * L) / (1 + A * ((L * L) - 1))
+                Sinh = Math.Sinh(kd0)
+                Coth = Math.Cosh(kd0) / Sinh
+                kd1 = kd0 - (kd0 - A * Coth) / (1 + A * ((Coth * Coth) - 1))
                 Err = 1 - (kd1 / kd0)
                 kd0 = kd1
             Loop
         End If
 
         kd = kd1
-        ' Me is needed because the local L shadows this field.
-        Me.L = twoPi * d / kd
+        L = twoPi * d / kd
         C = twoPi * d / T / kd
         Sinh2kd = Math.Sinh(2 * kd)
         Cg = C / 2 * (1 + (2 * kd) / Sinh2kd)
