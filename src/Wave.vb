@@ -71,11 +71,11 @@ Public Class Wave
     Public Sub Newton(ByVal d As Double, ByVal T As Double)
         Dim twoPi As Double = 2 * Math.PI, g As Double = 9.8
         Dim kd1 As Double, kd0 As Double
-        Dim A As Double, Err As Double, itmax As Integer, Eps As Double
+        Dim A As Double, Err As Double, deepLimit As Integer, Eps As Double
         Dim Sinh As Double, Coth As Double
         Dim Sinh2kd As Double
 
-        itmax = 100
+        deepLimit = 100
 
         ' Newton's method solves kd·tanh(kd) = A, where A is the deep-water kd. For example, d =
         ' 10 and T = 8 give A ≈ 0.63.
@@ -84,9 +84,9 @@ Public Class Wave
         Eps = 0.00001
 
         kd1 = 0
-        ' Above itmax (100), coth(kd) equals 1 in double precision, so kd is taken as A without
+        ' Above deepLimit (100), coth(kd) equals 1 in double precision, so kd is taken as A without
         ' iterating.
-        If A > itmax Then
+        If A > deepLimit Then
             kd1 = A
         ElseIf A < 1 Then
             kd0 = Math.Sqrt(d)
