@@ -22,14 +22,11 @@ Public Class Form1
         ' Must run first: it sets kd, k and L, which are read below.
         Wave.Newton(DD, PP)
 
-        Dim kd As Double = Wave.kd
-        Dim k As Double = Wave.k
-
         Me.Length.Text = Wave.L.ToString("f2")
         ' This ratio is only displayed; the D/L<0.2 limit is not enforced here.
         Me.DLratio.Text = (D / Wave.L).ToString("f2")
         Me.dLrate.Text = (DD / Wave.L).ToString("f2")
-        Wave.NormalForce(HH, PP, DD, NH, NT, kd, k, Cd, Cm, D)
+        Wave.NormalForce(HH, PP, DD, NH, NT, Wave.kd, Wave.k, Cd, Cm, D)
 
         Me.MaxF.Text = Wave.Fmax.ToString("f2")
         Me.MaxM.Text = Wave.FImax.ToString("f2")
