@@ -12,10 +12,10 @@ Public Class Wave
     Public k As Double
     Public C As Double
     Public Cg As Double
-    Public Fmax As Double ' Maximum force (N)
-    Public FDmax As Double ' Maximum drag force (N)
-    Public FImax As Double ' Maximum inertia force (N)
-    Public FLmax As Double ' Maximum lift force (N)
+    Public Fmax As Double ' Maximum force (kN)
+    Public FDmax As Double ' Maximum drag force (kN)
+    Public FImax As Double ' Maximum inertia force (kN)
+    Public FLmax As Double ' Maximum lift force (kN)
 
     Public Sub NormalForce(ByVal H As Double, ByVal T As Double, ByVal d As Double, ByVal Zdiv As Double, ByVal Tdiv As Double, ByVal kd As Double, ByVal k As Double, ByVal Cd As Double, ByVal Cm As Double, ByVal dia As Double)
         Dim twoPi As Double = 2 * Math.PI
